@@ -1,0 +1,134 @@
+Imports System.Threading
+Imports System.Windows.Forms
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Public ch As String
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ID_1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents Delay_in_PWait___dont_save As System.Windows.Forms.TextBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents exit_counter As System.Windows.Forms.Label
+    Friend WithEvents exit_msg As System.Windows.Forms.TextBox
+    Friend WithEvents exit_timer As System.Windows.Forms.Timer
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents Button62 As System.Windows.Forms.Button
+    Friend WithEvents jashn_list As System.Windows.Forms.CheckedListBox
+    Friend WithEvents ahangari_check As System.Windows.Forms.CheckBox
+    Friend WithEvents Button88 As System.Windows.Forms.Button
+    Friend WithEvents Last_KK1 As System.Windows.Forms.TextBox
+    Friend WithEvents Last_KK_ALL As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox8_dont_save As System.Windows.Forms.TextBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Button89 As System.Windows.Forms.Button
+    Friend WithEvents web2_cur_url As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
+    Friend WithEvents منوهایکمکیToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents قهرمانToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents منابعToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ساختمانهاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ماجراجوئیToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents تنظیمتمبازیToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents نمایشلاگوبToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents عمارتقهرمانToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button91 As System.Windows.Forms.Button
+    Friend WithEvents Button90 As System.Windows.Forms.Button
+    Friend WithEvents web2_Go_url As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents gharat_check As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox39 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button75 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents del_stop As System.Windows.Forms.Button
+    Friend WithEvents del_start As System.Windows.Forms.Button
+    Friend WithEvents del_check As System.Windows.Forms.CheckBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents del_az As System.Windows.Forms.TextBox
+    Friend WithEvents del_ta As System.Windows.Forms.TextBox
+    Friend WithEvents check_Update As System.Windows.Forms.Button
+
+    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
+        On Error Resume Next
+        ' Every activation switches back to the first tab.
+        TabControl1.SelectedTab = TabPage1
+    End Sub
+
+    ''' <summary>
+    ''' The start of "newdid=" is found in a lower-cased copy, but the cut is taken from the
+    ''' original text. For "x?newdid=123", InStr gives 3, a becomes 10, and Mid(s, 9, 4) yields
+    ''' "=123". The cut always runs to the end of the string.
+    ''' </summary>
+    Private Function find_newdid_in_string(ByVal s As String) As String
+        On Error Resume Next
+        Dim a As Integer = 0
+        Dim t As String = s.ToLower
+        a = InStr((t), "newdid=")
+        a = a + 7
+        t = s
+        t = Mid(t, a - 1, t.Length - a + 2)
+        t = fix_number(t)
+        ' Results of one character or fewer are never assigned, so the function then returns
+        ' Nothing.
+        If t.Length > 1 Then find_newdid_in_string = t
+    End Function
+
+    Private Function find_active_did(ByVal web As WebBrowser) As String
+        On Error Resume Next
+        Dim t As String = web.Document.GetElementById("currentVillage").GetAttribute("href").ToString
+        Dim a As Integer = 0
+        a = InStr((t.ToLower), "newdid=")
+        a = a + 7
+        t = Mid(t, a - 1, t.Length - a + 2)
+        t = fix_number(t)
+        ' The result is written to ID_1 rather than returned.
+        If t.Length > 1 Then ID_1.Text = t
+    End Function
+
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Any failed step, such as deleting a file that does not exist, is skipped and the
+        ' remaining saves and deletions still run.
+        On Error Resume Next
+
+        Form2.Hide()
+        ' These two handlers run before the prompt, so they also run when the user answers No.
+        Button20_Click(sender, e)
+        Button24_Click(sender, e)
+        Dim ds As DialogResult
+        ' The default button is No, so pressing Enter keeps the program open.
+        ds = MessageBox.Show("آیا میخواهید از برنامه خارج شوید ؟", "لطفا پاسخ دهید", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+        If ds = Windows.Forms.DialogResult.Yes Then
+            Me.Hide()
+            Delay_in_PWait___dont_save.Text = 0
+            Windows.Forms.Application.DoEvents()
+            Save_toText(TextBox18.Text, "C:\Trav_save\niro2.txt")
+            Save_toText(TextBox17.Text, "C:\Trav_save\niro1.txt")
+            Kill("C:\trav_save\" & ch)
+            Kill("C:\trav_save\rr.mmx")
+            Kill("C:\trav_save\ch.msx")
+            RegistryTools.SaveAllSettings(Application.ProductName & "1403", Me)
+            _pwait(3)
+
+            End
+        Else
+            ' Cancelling keeps the form open.
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub Form1_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
+        ' The form is maximized but hidden as soon as its handle exists.
+        Me.WindowState = FormWindowState.Maximized
+        Me.Visible = False
+        Me.Hide()
+    End Sub
+
+End Class
