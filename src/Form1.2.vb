@@ -131,4 +131,47 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
+    Private Sub Button24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button24.Click
+        ' Stop all: every running job ends.
+        working = False
+        runed = False
+        majara_running = False
+        repeat_all = False
+        rep_kar = False
+        button5_runing = False
+        dar_hale_kar.Checked = False
+        CheckBox2.Checked = False
+        del_check.Checked = False
+        run_label.Text = "-"
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button20.Click
+        ' Cancels the timed exit.
+        exit_timer.Stop()
+        exit_counter.Text = ""
+    End Sub
+
+    Friend Sub Save_toText(ByVal text As String, ByVal path As String)
+        System.IO.File.WriteAllText(path, text)
+    End Sub
+
+    ''' <summary>
+    ''' Waits the seconds asked plus the extra seconds typed in Delay_in_PWait___dont_save, keeping the
+    ''' window responsive.
+    ''' </summary>
+    Friend Sub _pwait(ByVal seconds As Double)
+        Dim until As Date = Now.AddSeconds(seconds + Val(Delay_in_PWait___dont_save.Text))
+        Do While Now < until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' The first run of digits in s, "" where there is none.
+    ''' </summary>
+    Friend Function fix_number(ByVal s As String) As String
+        Return System.Text.RegularExpressions.Regex.Match(s, "[0-9]+").Value
+    End Function
+
 End Class

@@ -5,6 +5,871 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.AI = New System.Windows.Forms.CheckBox()
+        Me.ALL_Village = New System.Windows.Forms.CheckBox()
+        Me.ANBAR_EZAFI = New System.Windows.Forms.CheckBox()
+        Me.Button18 = New System.Windows.Forms.Button()
+        Me.Button22 = New System.Windows.Forms.Button()
+        Me.Button23 = New System.Windows.Forms.Button()
+        Me.Button24 = New System.Windows.Forms.Button()
+        Me.Button26 = New System.Windows.Forms.Button()
+        Me.Button28 = New System.Windows.Forms.Button()
+        Me.Button29 = New System.Windows.Forms.Button()
+        Me.Button30 = New System.Windows.Forms.Button()
+        Me.Button31 = New System.Windows.Forms.Button()
+        Me.Button34 = New System.Windows.Forms.Button()
+        Me.Button35 = New System.Windows.Forms.Button()
+        Me.Button36 = New System.Windows.Forms.Button()
+        Me.Button37 = New System.Windows.Forms.Button()
+        Me.Button39 = New System.Windows.Forms.Button()
+        Me.Button44 = New System.Windows.Forms.Button()
+        Me.Button45 = New System.Windows.Forms.Button()
+        Me.Button46 = New System.Windows.Forms.Button()
+        Me.Button47 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button63 = New System.Windows.Forms.Button()
+        Me.Button67 = New System.Windows.Forms.Button()
+        Me.Button68 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button71 = New System.Windows.Forms.Button()
+        Me.Button72 = New System.Windows.Forms.Button()
+        Me.Button74 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox18 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox19 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox20 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox21 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox22 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox23 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox24 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox25 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox26 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox27 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox28 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox29 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox30 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox31 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox32 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox33 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox34 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox35 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox36 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox37 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox38 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Gold_up_Level = New System.Windows.Forms.TextBox()
+        Me.Gold_up_Level_check = New System.Windows.Forms.CheckBox()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox19 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox20 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.ListBox5 = New System.Windows.Forms.ListBox()
+        Me.Max_level_1 = New System.Windows.Forms.TextBox()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Plan3_ID_Counter = New System.Windows.Forms.TextBox()
+        Me.SplitContainer2 = New System.Windows.Forms.SplitContainer()
+        Me.StatusStrip2 = New System.Windows.Forms.StatusStrip()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.TabPage6 = New System.Windows.Forms.TabPage()
+        Me.TextBox11 = New System.Windows.Forms.TextBox()
+        Me.TextBox12 = New System.Windows.Forms.TextBox()
+        Me.TextBox13 = New System.Windows.Forms.TextBox()
+        Me.TextBox14 = New System.Windows.Forms.TextBox()
+        Me.TextBox15 = New System.Windows.Forms.TextBox()
+        Me.TextBox16 = New System.Windows.Forms.TextBox()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.TextBox25 = New System.Windows.Forms.TextBox()
+        Me.TextBox26 = New System.Windows.Forms.TextBox()
+        Me.TextBox27 = New System.Windows.Forms.TextBox()
+        Me.TextBox28 = New System.Windows.Forms.TextBox()
+        Me.TextBox29 = New System.Windows.Forms.TextBox()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.TextBox30 = New System.Windows.Forms.TextBox()
+        Me.TextBox31 = New System.Windows.Forms.TextBox()
+        Me.TextBox32 = New System.Windows.Forms.TextBox()
+        Me.TextBox33 = New System.Windows.Forms.TextBox()
+        Me.TextBox34 = New System.Windows.Forms.TextBox()
+        Me.TextBox35 = New System.Windows.Forms.TextBox()
+        Me.TextBox36 = New System.Windows.Forms.TextBox()
+        Me.TextBox37 = New System.Windows.Forms.TextBox()
+        Me.TextBox38 = New System.Windows.Forms.TextBox()
+        Me.TextBox40 = New System.Windows.Forms.TextBox()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Up_Res_ta = New System.Windows.Forms.TextBox()
+        Me.ch_send_majra = New System.Windows.Forms.CheckBox()
+        Me.check_ordogah = New System.Windows.Forms.Label()
+        Me.check_sakht = New System.Windows.Forms.CheckBox()
+        Me.chk_ahangari = New System.Windows.Forms.CheckBox()
+        Me.chk_dar_alfonon = New System.Windows.Forms.CheckBox()
+        Me.dar_hale_kar = New System.Windows.Forms.CheckBox()
+        Me.end_Counter_majara = New System.Windows.Forms.TextBox()
+        Me.list_sat = New System.Windows.Forms.ListBox()
+        Me.log_plan3__dont_save = New System.Windows.Forms.TextBox()
+        Me.majara_taa_counter = New System.Windows.Forms.TextBox()
+        Me.run_label = New System.Windows.Forms.Label()
+        Me.sakht_az = New System.Windows.Forms.TextBox()
+        Me.sakht_chandomi = New System.Windows.Forms.TextBox()
+        Me.sakht_ta = New System.Windows.Forms.TextBox()
+        Me.sakht_wait = New System.Windows.Forms.TextBox()
+        Me.stat_sakht = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.up_res_all = New System.Windows.Forms.CheckBox()
+        Me.waiting_majera1 = New System.Windows.Forms.TextBox()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ID_1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TextBox17 = New System.Windows.Forms.TextBox()
+        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.Delay_in_PWait___dont_save = New System.Windows.Forms.TextBox()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.exit_counter = New System.Windows.Forms.Label()
+        Me.exit_msg = New System.Windows.Forms.TextBox()
+        Me.exit_timer = New System.Windows.Forms.Timer(Me.components)
+        Me.TabPage9 = New System.Windows.Forms.TabPage()
+        Me.Button62 = New System.Windows.Forms.Button()
+        Me.jashn_list = New System.Windows.Forms.CheckedListBox()
+        Me.ahangari_check = New System.Windows.Forms.CheckBox()
+        Me.Button88 = New System.Windows.Forms.Button()
+        Me.Last_KK1 = New System.Windows.Forms.TextBox()
+        Me.Last_KK_ALL = New System.Windows.Forms.TextBox()
+        Me.TextBox8_dont_save = New System.Windows.Forms.TextBox()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Button89 = New System.Windows.Forms.Button()
+        Me.web2_cur_url = New System.Windows.Forms.TextBox()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.MenuStrip2 = New System.Windows.Forms.MenuStrip()
+        Me.منوهایکمکیToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.قهرمانToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.منابعToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ساختمانهاToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ماجراجوئیToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.تنظیمتمبازیToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.نمایشلاگوبToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.عمارتقهرمانToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Button91 = New System.Windows.Forms.Button()
+        Me.Button90 = New System.Windows.Forms.Button()
+        Me.web2_Go_url = New System.Windows.Forms.TextBox()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.gharat_check = New System.Windows.Forms.CheckBox()
+        Me.GroupBox21 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox39 = New System.Windows.Forms.CheckBox()
+        Me.Button75 = New System.Windows.Forms.Button()
+        Me.GroupBox17 = New System.Windows.Forms.GroupBox()
+        Me.del_stop = New System.Windows.Forms.Button()
+        Me.del_start = New System.Windows.Forms.Button()
+        Me.del_check = New System.Windows.Forms.CheckBox()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.del_az = New System.Windows.Forms.TextBox()
+        Me.del_ta = New System.Windows.Forms.TextBox()
+        Me.check_Update = New System.Windows.Forms.Button()
+        Me.web2 = New System.Windows.Forms.WebBrowser()
+        Me.Button20 = New System.Windows.Forms.Button()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        Me.GroupBox8.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.StatusStrip2.SuspendLayout()
+        Me.TabPage6.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.SplitContainer2.SuspendLayout()
+        Me.SplitContainer2.Panel1.SuspendLayout()
+        Me.SplitContainer2.Panel2.SuspendLayout()
+        Me.GroupBox20.SuspendLayout()
+        Me.GroupBox14.SuspendLayout()
+        Me.TabPage9.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.GroupBox21.SuspendLayout()
+        Me.GroupBox17.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.MenuStrip2.SuspendLayout()
+        Me.SuspendLayout()
+        InitializeComponentPart3()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage6)
+        Me.TabControl1.Controls.Add(Me.TabPage9)
+        Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControl1.Name = "TabControl1"
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Controls.Add(Me.Button24)
+        Me.TabPage1.Controls.Add(Me.Button28)
+        Me.TabPage1.Controls.Add(Me.Button29)
+        Me.TabPage1.Controls.Add(Me.Button30)
+        Me.TabPage1.Controls.Add(Me.Button31)
+        Me.TabPage1.Controls.Add(Me.Button35)
+        Me.TabPage1.Controls.Add(Me.Button6)
+        Me.TabPage1.Controls.Add(Me.ComboBox1)
+        Me.TabPage1.Controls.Add(Me.GroupBox2)
+        Me.TabPage1.Controls.Add(Me.GroupBox3)
+        Me.TabPage1.Controls.Add(Me.GroupBox6)
+        Me.TabPage1.Controls.Add(Me.Label11)
+        Me.TabPage1.Controls.Add(Me.Label12)
+        Me.TabPage1.Controls.Add(Me.Label15)
+        Me.TabPage1.Controls.Add(Me.Label16)
+        Me.TabPage1.Controls.Add(Me.Label17)
+        Me.TabPage1.Controls.Add(Me.Label38)
+        Me.TabPage1.Controls.Add(Me.Label39)
+        Me.TabPage1.Controls.Add(Me.Label57)
+        Me.TabPage1.Controls.Add(Me.Label58)
+        Me.TabPage1.Controls.Add(Me.StatusStrip2)
+        Me.TabPage1.Controls.Add(Me.TextBox14)
+        Me.TabPage1.Controls.Add(Me.check_sakht)
+        Me.TabPage1.Controls.Add(Me.run_label)
+        Me.TabPage1.Controls.Add(Me.sakht_az)
+        Me.TabPage1.Controls.Add(Me.sakht_chandomi)
+        Me.TabPage1.Controls.Add(Me.sakht_ta)
+        Me.TabPage1.Controls.Add(Me.sakht_wait)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Size = New System.Drawing.Size(1276, 560)
+        Me.TabPage1.Text = "TabPage1"
+        '
+        'TabPage9
+        '
+        Me.TabPage9.Controls.Add(Me.GroupBox5)
+        Me.TabPage9.Controls.Add(Me.GroupBox21)
+        Me.TabPage9.Controls.Add(Me.GroupBox17)
+        Me.TabPage9.Controls.Add(Me.jashn_list)
+        Me.TabPage9.Controls.Add(Me.Button62)
+        Me.TabPage9.Controls.Add(Me.ahangari_check)
+        Me.TabPage9.Controls.Add(Me.Button88)
+        Me.TabPage9.Controls.Add(Me.Button2)
+        Me.TabPage9.Controls.Add(Me.Last_KK1)
+        Me.TabPage9.Controls.Add(Me.Last_KK_ALL)
+        Me.TabPage9.Controls.Add(Me.TextBox17)
+        Me.TabPage9.Controls.Add(Me.TextBox18)
+        Me.TabPage9.Controls.Add(Me.Delay_in_PWait___dont_save)
+        Me.TabPage9.Controls.Add(Me.exit_counter)
+        Me.TabPage9.Controls.Add(Me.exit_msg)
+        Me.TabPage9.Controls.Add(Me.Button20)
+        Me.TabPage9.Controls.Add(Me.check_Update)
+        Me.TabPage9.Controls.Add(Me.TextBox8_dont_save)
+        Me.TabPage9.Controls.Add(Me.Panel7)
+        Me.TabPage9.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage9.Name = "TabPage9"
+        Me.TabPage9.Size = New System.Drawing.Size(1276, 560)
+        Me.TabPage9.Text = "TabPage9"
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Location = New System.Drawing.Point(8, 6)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(200, 44)
+        Me.GroupBox5.Controls.Add(Me.gharat_check)
+        '
+        'gharat_check
+        '
+        Me.gharat_check.Location = New System.Drawing.Point(10, 18)
+        Me.gharat_check.Name = "gharat_check"
+        Me.gharat_check.Size = New System.Drawing.Size(180, 20)
+        Me.gharat_check.Text = "غارت"
+        '
+        'GroupBox21
+        '
+        Me.GroupBox21.Location = New System.Drawing.Point(8, 54)
+        Me.GroupBox21.Name = "GroupBox21"
+        Me.GroupBox21.Size = New System.Drawing.Size(200, 48)
+        Me.GroupBox21.Controls.Add(Me.CheckBox39)
+        Me.GroupBox21.Controls.Add(Me.Button75)
+        '
+        'CheckBox39
+        '
+        Me.CheckBox39.Location = New System.Drawing.Point(10, 20)
+        Me.CheckBox39.Name = "CheckBox39"
+        Me.CheckBox39.Size = New System.Drawing.Size(20, 20)
+        '
+        'Button75
+        '
+        Me.Button75.Location = New System.Drawing.Point(40, 16)
+        Me.Button75.Name = "Button75"
+        Me.Button75.Size = New System.Drawing.Size(150, 25)
+        Me.Button75.Text = "شروع / توقف"
+        '
+        'GroupBox17
+        '
+        Me.GroupBox17.Location = New System.Drawing.Point(8, 106)
+        Me.GroupBox17.Name = "GroupBox17"
+        Me.GroupBox17.Size = New System.Drawing.Size(200, 106)
+        Me.GroupBox17.Controls.Add(Me.del_start)
+        Me.GroupBox17.Controls.Add(Me.del_stop)
+        Me.GroupBox17.Controls.Add(Me.del_check)
+        Me.GroupBox17.Controls.Add(Me.Label67)
+        Me.GroupBox17.Controls.Add(Me.del_az)
+        Me.GroupBox17.Controls.Add(Me.Label68)
+        Me.GroupBox17.Controls.Add(Me.del_ta)
+        '
+        'del_start
+        '
+        Me.del_start.Location = New System.Drawing.Point(10, 18)
+        Me.del_start.Name = "del_start"
+        Me.del_start.Size = New System.Drawing.Size(85, 25)
+        Me.del_start.Text = "شروع"
+        '
+        'del_stop
+        '
+        Me.del_stop.Location = New System.Drawing.Point(105, 18)
+        Me.del_stop.Name = "del_stop"
+        Me.del_stop.Size = New System.Drawing.Size(85, 25)
+        Me.del_stop.Text = "توقف"
+        '
+        'del_check
+        '
+        Me.del_check.Location = New System.Drawing.Point(10, 48)
+        Me.del_check.Name = "del_check"
+        Me.del_check.Size = New System.Drawing.Size(180, 20)
+        Me.del_check.Text = "درحال کار"
+        Me.del_check.Enabled = False
+        '
+        'Label67
+        '
+        Me.Label67.Location = New System.Drawing.Point(10, 78)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(30, 20)
+        Me.Label67.Text = "از :"
+        '
+        'del_az
+        '
+        Me.del_az.Location = New System.Drawing.Point(40, 76)
+        Me.del_az.Name = "del_az"
+        Me.del_az.Size = New System.Drawing.Size(50, 20)
+        '
+        'Label68
+        '
+        Me.Label68.Location = New System.Drawing.Point(100, 78)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(30, 20)
+        Me.Label68.Text = "تا :"
+        '
+        'del_ta
+        '
+        Me.del_ta.Location = New System.Drawing.Point(130, 76)
+        Me.del_ta.Name = "del_ta"
+        Me.del_ta.Size = New System.Drawing.Size(50, 20)
+        '
+        'jashn_list
+        '
+        Me.jashn_list.Location = New System.Drawing.Point(8, 218)
+        Me.jashn_list.Name = "jashn_list"
+        Me.jashn_list.Size = New System.Drawing.Size(200, 94)
+        '
+        'Button62
+        '
+        Me.Button62.Location = New System.Drawing.Point(8, 314)
+        Me.Button62.Name = "Button62"
+        Me.Button62.Size = New System.Drawing.Size(200, 25)
+        Me.Button62.Text = "انتخاب همه"
+        '
+        'ahangari_check
+        '
+        Me.ahangari_check.Location = New System.Drawing.Point(8, 347)
+        Me.ahangari_check.Name = "ahangari_check"
+        Me.ahangari_check.Size = New System.Drawing.Size(95, 20)
+        Me.ahangari_check.Text = "آهنگری"
+        '
+        'Button88
+        '
+        Me.Button88.Location = New System.Drawing.Point(108, 344)
+        Me.Button88.Name = "Button88"
+        Me.Button88.Size = New System.Drawing.Size(100, 25)
+        Me.Button88.Text = "شروع / توقف"
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(8, 374)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(200, 25)
+        '
+        'Last_KK1
+        '
+        Me.Last_KK1.Location = New System.Drawing.Point(8, 404)
+        Me.Last_KK1.Name = "Last_KK1"
+        Me.Last_KK1.Size = New System.Drawing.Size(97, 20)
+        '
+        'Last_KK_ALL
+        '
+        Me.Last_KK_ALL.Location = New System.Drawing.Point(111, 404)
+        Me.Last_KK_ALL.Name = "Last_KK_ALL"
+        Me.Last_KK_ALL.Size = New System.Drawing.Size(97, 20)
+        '
+        'TextBox17
+        '
+        Me.TextBox17.Location = New System.Drawing.Point(8, 430)
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Size = New System.Drawing.Size(97, 20)
+        '
+        'TextBox18
+        '
+        Me.TextBox18.Location = New System.Drawing.Point(111, 430)
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Size = New System.Drawing.Size(97, 20)
+        '
+        'Delay_in_PWait___dont_save
+        '
+        Me.Delay_in_PWait___dont_save.Location = New System.Drawing.Point(8, 456)
+        Me.Delay_in_PWait___dont_save.Name = "Delay_in_PWait___dont_save"
+        Me.Delay_in_PWait___dont_save.Size = New System.Drawing.Size(97, 20)
+        '
+        'exit_counter
+        '
+        Me.exit_counter.Location = New System.Drawing.Point(8, 484)
+        Me.exit_counter.Name = "exit_counter"
+        Me.exit_counter.Size = New System.Drawing.Size(40, 20)
+        '
+        'exit_msg
+        '
+        Me.exit_msg.Location = New System.Drawing.Point(52, 482)
+        Me.exit_msg.Name = "exit_msg"
+        Me.exit_msg.Size = New System.Drawing.Size(156, 20)
+        '
+        'Button20
+        '
+        Me.Button20.Location = New System.Drawing.Point(8, 508)
+        Me.Button20.Name = "Button20"
+        Me.Button20.Size = New System.Drawing.Size(97, 25)
+        Me.Button20.Text = "لغو خروج"
+        '
+        'check_Update
+        '
+        Me.check_Update.Location = New System.Drawing.Point(111, 508)
+        Me.check_Update.Name = "check_Update"
+        Me.check_Update.Size = New System.Drawing.Size(97, 25)
+        Me.check_Update.Text = "بررسی نسخه جدید"
+        '
+        'TextBox8_dont_save
+        '
+        Me.TextBox8_dont_save.Location = New System.Drawing.Point(216, 6)
+        Me.TextBox8_dont_save.Name = "TextBox8_dont_save"
+        Me.TextBox8_dont_save.Size = New System.Drawing.Size(250, 544)
+        Me.TextBox8_dont_save.Multiline = True
+        Me.TextBox8_dont_save.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBox8_dont_save.Visible = False
+        '
+        'Panel7
+        '
+        Me.Panel7.Controls.Add(Me.web2)
+        Me.Panel7.Controls.Add(Me.MenuStrip2)
+        Me.Panel7.Controls.Add(Me.Label66)
+        Me.Panel7.Controls.Add(Me.web2_cur_url)
+        Me.Panel7.Controls.Add(Me.Button89)
+        Me.Panel7.Controls.Add(Me.web2_Go_url)
+        Me.Panel7.Controls.Add(Me.Button90)
+        Me.Panel7.Controls.Add(Me.Button91)
+        Me.Panel7.Location = New System.Drawing.Point(474, 6)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Padding = New System.Windows.Forms.Padding(0, 60, 0, 0)
+        Me.Panel7.Size = New System.Drawing.Size(796, 548)
+        '
+        'MenuStrip2
+        '
+        Me.MenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.منوهایکمکیToolStripMenuItem, Me.ID_1})
+        Me.MenuStrip2.Name = "MenuStrip2"
+        '
+        'منوهایکمکیToolStripMenuItem
+        '
+        Me.منوهایکمکیToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.قهرمانToolStripMenuItem, Me.منابعToolStripMenuItem, Me.ساختمانهاToolStripMenuItem, Me.ماجراجوئیToolStripMenuItem, Me.تنظیمتمبازیToolStripMenuItem, Me.نمایشلاگوبToolStripMenuItem, Me.عمارتقهرمانToolStripMenuItem})
+        Me.منوهایکمکیToolStripMenuItem.Name = "منوهایکمکیToolStripMenuItem"
+        Me.منوهایکمکیToolStripMenuItem.Text = "منوهای کمکی"
+        '
+        'قهرمانToolStripMenuItem
+        '
+        Me.قهرمانToolStripMenuItem.Name = "قهرمانToolStripMenuItem"
+        Me.قهرمانToolStripMenuItem.Text = "قهرمان"
+        '
+        'منابعToolStripMenuItem
+        '
+        Me.منابعToolStripMenuItem.Name = "منابعToolStripMenuItem"
+        Me.منابعToolStripMenuItem.Text = "منابع"
+        '
+        'ساختمانهاToolStripMenuItem
+        '
+        Me.ساختمانهاToolStripMenuItem.Name = "ساختمانهاToolStripMenuItem"
+        Me.ساختمانهاToolStripMenuItem.Text = "ساختمانها"
+        '
+        'ماجراجوئیToolStripMenuItem
+        '
+        Me.ماجراجوئیToolStripMenuItem.Name = "ماجراجوئیToolStripMenuItem"
+        Me.ماجراجوئیToolStripMenuItem.Text = "ماجراجوئی"
+        '
+        'تنظیمتمبازیToolStripMenuItem
+        '
+        Me.تنظیمتمبازیToolStripMenuItem.Name = "تنظیمتمبازیToolStripMenuItem"
+        Me.تنظیمتمبازیToolStripMenuItem.Text = "تنظیمات بازی"
+        '
+        'نمایشلاگوبToolStripMenuItem
+        '
+        Me.نمایشلاگوبToolStripMenuItem.Name = "نمایشلاگوبToolStripMenuItem"
+        Me.نمایشلاگوبToolStripMenuItem.Text = "نمایش لاگ وب"
+        '
+        'عمارتقهرمانToolStripMenuItem
+        '
+        Me.عمارتقهرمانToolStripMenuItem.Name = "عمارتقهرمانToolStripMenuItem"
+        Me.عمارتقهرمانToolStripMenuItem.Text = "عمارت قهرمان"
+        '
+        'ID_1
+        '
+        Me.ID_1.Name = "ID_1"
+        '
+        'Label66
+        '
+        Me.Label66.Location = New System.Drawing.Point(6, 8)
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(50, 20)
+        Me.Label66.Text = "آدرس :"
+        '
+        'web2_cur_url
+        '
+        Me.web2_cur_url.Location = New System.Drawing.Point(60, 6)
+        Me.web2_cur_url.Name = "web2_cur_url"
+        Me.web2_cur_url.Size = New System.Drawing.Size(600, 20)
+        '
+        'Button89
+        '
+        Me.Button89.Location = New System.Drawing.Point(666, 4)
+        Me.Button89.Name = "Button89"
+        Me.Button89.Size = New System.Drawing.Size(120, 25)
+        Me.Button89.Text = "آدرس فعلی"
+        '
+        'web2_Go_url
+        '
+        Me.web2_Go_url.Location = New System.Drawing.Point(60, 34)
+        Me.web2_Go_url.Name = "web2_Go_url"
+        Me.web2_Go_url.Size = New System.Drawing.Size(510, 20)
+        '
+        'Button90
+        '
+        Me.Button90.Location = New System.Drawing.Point(576, 32)
+        Me.Button90.Name = "Button90"
+        Me.Button90.Size = New System.Drawing.Size(100, 25)
+        Me.Button90.Text = "برو"
+        '
+        'Button91
+        '
+        Me.Button91.Location = New System.Drawing.Point(686, 32)
+        Me.Button91.Name = "Button91"
+        Me.Button91.Size = New System.Drawing.Size(100, 25)
+        Me.Button91.Text = "بازگشت"
+        '
+        'web2
+        '
+        Me.web2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.web2.Name = "web2"
+        '
+        'ALL_Village
+        '
+        Me.ALL_Village.Name = "ALL_Village"
+        '
+        'Button63
+        '
+        Me.Button63.Name = "Button63"
+        '
+        'Button67
+        '
+        Me.Button67.Name = "Button67"
+        '
+        'Button7
+        '
+        Me.Button7.Name = "Button7"
+        '
+        'CheckBox18
+        '
+        Me.CheckBox18.Name = "CheckBox18"
+        '
+        'CheckBox19
+        '
+        Me.CheckBox19.Name = "CheckBox19"
+        '
+        'CheckBox20
+        '
+        Me.CheckBox20.Name = "CheckBox20"
+        '
+        'CheckBox21
+        '
+        Me.CheckBox21.Name = "CheckBox21"
+        '
+        'CheckBox22
+        '
+        Me.CheckBox22.Name = "CheckBox22"
+        '
+        'CheckBox23
+        '
+        Me.CheckBox23.Name = "CheckBox23"
+        '
+        'CheckBox24
+        '
+        Me.CheckBox24.Name = "CheckBox24"
+        '
+        'CheckBox25
+        '
+        Me.CheckBox25.Name = "CheckBox25"
+        '
+        'CheckBox26
+        '
+        Me.CheckBox26.Name = "CheckBox26"
+        '
+        'CheckBox27
+        '
+        Me.CheckBox27.Name = "CheckBox27"
+        '
+        'CheckBox28
+        '
+        Me.CheckBox28.Name = "CheckBox28"
+        '
+        'CheckBox29
+        '
+        Me.CheckBox29.Name = "CheckBox29"
+        '
+        'CheckBox30
+        '
+        Me.CheckBox30.Name = "CheckBox30"
+        '
+        'CheckBox31
+        '
+        Me.CheckBox31.Name = "CheckBox31"
+        '
+        'CheckBox32
+        '
+        Me.CheckBox32.Name = "CheckBox32"
+        '
+        'CheckBox33
+        '
+        Me.CheckBox33.Name = "CheckBox33"
+        '
+        'CheckBox34
+        '
+        Me.CheckBox34.Name = "CheckBox34"
+        '
+        'CheckBox35
+        '
+        Me.CheckBox35.Name = "CheckBox35"
+        '
+        'CheckBox36
+        '
+        Me.CheckBox36.Name = "CheckBox36"
+        '
+        'CheckBox37
+        '
+        Me.CheckBox37.Name = "CheckBox37"
+        '
+        'CheckBox38
+        '
+        Me.CheckBox38.Name = "CheckBox38"
+        '
+        'Gold_up_Level
+        '
+        Me.Gold_up_Level.Name = "Gold_up_Level"
+        '
+        'GroupBox19
+        '
+        Me.GroupBox19.Name = "GroupBox19"
+        '
+        'Label4
+        '
+        Me.Label4.Name = "Label4"
+        '
+        'Label6
+        '
+        Me.Label6.Name = "Label6"
+        '
+        'Label7
+        '
+        Me.Label7.Name = "Label7"
+        '
+        'ListBox5
+        '
+        Me.ListBox5.Name = "ListBox5"
+        '
+        'Panel2
+        '
+        Me.Panel2.Name = "Panel2"
+        '
+        'Plan3_ID_Counter
+        '
+        Me.Plan3_ID_Counter.Name = "Plan3_ID_Counter"
+        '
+        'TextBox25
+        '
+        Me.TextBox25.Name = "TextBox25"
+        '
+        'TextBox26
+        '
+        Me.TextBox26.Name = "TextBox26"
+        '
+        'TextBox27
+        '
+        Me.TextBox27.Name = "TextBox27"
+        '
+        'TextBox28
+        '
+        Me.TextBox28.Name = "TextBox28"
+        '
+        'TextBox29
+        '
+        Me.TextBox29.Name = "TextBox29"
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Name = "TextBox3"
+        '
+        'TextBox30
+        '
+        Me.TextBox30.Name = "TextBox30"
+        '
+        'TextBox31
+        '
+        Me.TextBox31.Name = "TextBox31"
+        '
+        'TextBox32
+        '
+        Me.TextBox32.Name = "TextBox32"
+        '
+        'TextBox33
+        '
+        Me.TextBox33.Name = "TextBox33"
+        '
+        'TextBox34
+        '
+        Me.TextBox34.Name = "TextBox34"
+        '
+        'TextBox35
+        '
+        Me.TextBox35.Name = "TextBox35"
+        '
+        'TextBox36
+        '
+        Me.TextBox36.Name = "TextBox36"
+        '
+        'TextBox37
+        '
+        Me.TextBox37.Name = "TextBox37"
+        '
+        'TextBox38
+        '
+        Me.TextBox38.Name = "TextBox38"
+        '
+        'TextBox40
+        '
+        Me.TextBox40.Name = "TextBox40"
+        '
+        'Up_Res_ta
+        '
+        Me.Up_Res_ta.Name = "Up_Res_ta"
+        '
+        'ch_send_majra
+        '
+        Me.ch_send_majra.Name = "ch_send_majra"
+        '
+        'end_Counter_majara
+        '
+        Me.end_Counter_majara.Name = "end_Counter_majara"
+        '
+        'list_sat
+        '
+        Me.list_sat.Name = "list_sat"
+        '
+        'up_res_all
+        '
+        Me.up_res_all.Name = "up_res_all"
+        '
+        'Form1
+        '
+        Me.ClientSize = New System.Drawing.Size(1284, 586)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Name = "Form1"
+        Me.MenuStrip2.ResumeLayout(False)
+        Me.MenuStrip2.PerformLayout()
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel7.PerformLayout()
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox17.PerformLayout()
+        Me.GroupBox21.ResumeLayout(False)
+        Me.GroupBox21.PerformLayout()
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.TabPage9.ResumeLayout(False)
+        Me.TabPage9.PerformLayout()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        Me.GroupBox20.ResumeLayout(False)
+        Me.GroupBox20.PerformLayout()
+        Me.SplitContainer2.Panel2.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.PerformLayout()
+        Me.SplitContainer2.Panel1.ResumeLayout(False)
+        Me.SplitContainer2.Panel1.PerformLayout()
+        Me.SplitContainer2.ResumeLayout(False)
+        Me.SplitContainer2.PerformLayout()
+        Me.TabPage2.ResumeLayout(False)
+        Me.TabPage2.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.TabPage6.ResumeLayout(False)
+        Me.TabPage6.PerformLayout()
+        Me.StatusStrip2.ResumeLayout(False)
+        Me.StatusStrip2.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabControl1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Button31.TabIndex = 42
@@ -1105,5 +1970,150 @@ Partial Class Form1
         Me.Label54.Text = "7"
         '
     End Sub
+
+    Friend WithEvents AI As System.Windows.Forms.CheckBox
+    Friend WithEvents ALL_Village As System.Windows.Forms.CheckBox
+    Friend WithEvents ANBAR_EZAFI As System.Windows.Forms.CheckBox
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents Button44 As System.Windows.Forms.Button
+    Friend WithEvents Button45 As System.Windows.Forms.Button
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents Button47 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button63 As System.Windows.Forms.Button
+    Friend WithEvents Button67 As System.Windows.Forms.Button
+    Friend WithEvents Button68 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button71 As System.Windows.Forms.Button
+    Friend WithEvents Button72 As System.Windows.Forms.Button
+    Friend WithEvents Button74 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox27 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox29 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox30 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox31 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox32 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox33 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox34 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox35 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox36 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox37 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox38 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Gold_up_Level As System.Windows.Forms.TextBox
+    Friend WithEvents Gold_up_Level_check As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents Max_level_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Plan3_ID_Counter As System.Windows.Forms.TextBox
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox33 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox34 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox35 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Up_Res_ta As System.Windows.Forms.TextBox
+    Friend WithEvents ch_send_majra As System.Windows.Forms.CheckBox
+    Friend WithEvents check_ordogah As System.Windows.Forms.Label
+    Friend WithEvents check_sakht As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ahangari As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_dar_alfonon As System.Windows.Forms.CheckBox
+    Friend WithEvents dar_hale_kar As System.Windows.Forms.CheckBox
+    Friend WithEvents end_Counter_majara As System.Windows.Forms.TextBox
+    Friend WithEvents list_sat As System.Windows.Forms.ListBox
+    Friend WithEvents log_plan3__dont_save As System.Windows.Forms.TextBox
+    Friend WithEvents majara_taa_counter As System.Windows.Forms.TextBox
+    Friend WithEvents run_label As System.Windows.Forms.Label
+    Friend WithEvents sakht_az As System.Windows.Forms.TextBox
+    Friend WithEvents sakht_chandomi As System.Windows.Forms.TextBox
+    Friend WithEvents sakht_ta As System.Windows.Forms.TextBox
+    Friend WithEvents sakht_wait As System.Windows.Forms.TextBox
+    Friend WithEvents stat_sakht As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents up_res_all As System.Windows.Forms.CheckBox
+    Friend WithEvents waiting_majera1 As System.Windows.Forms.TextBox
+    Friend WithEvents web2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Button20 As System.Windows.Forms.Button
 
 End Class

@@ -1,0 +1,4 @@
+Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+End Class
