@@ -174,4 +174,114 @@ Partial Public Class Form1
         Return System.Text.RegularExpressions.Regex.Match(s, "[0-9]+").Value
     End Function
 
+    Private Sub Label65_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label65.Click
+        ' Shows the plan-3 log, and hides it on the next click.
+        log_plan3__dont_save.Visible = Not log_plan3__dont_save.Visible
+    End Sub
+
+    Private Sub Button90_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button90.Click
+        ' Go: web2 goes to the address in web2_Go_url, which is shown and logged.
+        On Error Resume Next
+        web2_cur_url.Text = web2_Go_url.Text
+        TextBox8_dont_save.AppendText(web2_Go_url.Text & vbCrLf)
+        web2.Navigate(web2_Go_url.Text)
+    End Sub
+
+    Private Sub Button91_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button91.Click
+        On Error Resume Next
+        web2.GoBack()
+    End Sub
+
+    Private Sub Button89_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button89.Click
+        On Error Resume Next
+        web2_cur_url.Text = web2.Url.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Goes to a page of the game server, whose scheme and host are those of the address in
+    ''' web2_Go_url. Without an address there nothing happens.
+    ''' </summary>
+    Private Sub go_game_page(ByVal page As String)
+        Dim server As Uri = Nothing
+        If Not Uri.TryCreate(web2_Go_url.Text, UriKind.Absolute, server) Then Exit Sub
+        web2_Go_url.Text = server.GetLeftPart(UriPartial.Authority) & "/" & page
+        Button90_Click(Button90, EventArgs.Empty)
+    End Sub
+
+    Private Sub قهرمانToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles قهرمانToolStripMenuItem.Click
+        go_game_page("hero.php")
+    End Sub
+
+    Private Sub منابعToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles منابعToolStripMenuItem.Click
+        go_game_page("dorf1.php")
+    End Sub
+
+    Private Sub ساختمانهاToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ساختمانهاToolStripMenuItem.Click
+        go_game_page("dorf2.php")
+    End Sub
+
+    Private Sub ماجراجوئیToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ماجراجوئیToolStripMenuItem.Click
+        go_game_page("hero_adventure.php")
+    End Sub
+
+    Private Sub تنظیمتمبازیToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles تنظیمتمبازیToolStripMenuItem.Click
+        go_game_page("options.php")
+    End Sub
+
+    Private Sub عمارتقهرمانToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles عمارتقهرمانToolStripMenuItem.Click
+        go_game_page("build.php?gid=37")
+    End Sub
+
+    Private Sub نمایشلاگوبToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles نمایشلاگوبToolStripMenuItem.Click
+        ' Shows the web log, and hides it on the next click.
+        TextBox8_dont_save.Visible = Not TextBox8_dont_save.Visible
+    End Sub
+
+    Private Sub TabPage9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage9.Click
+        TextBox8_dont_save.Visible = False
+    End Sub
+
+    Private Sub del_start_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles del_start.Click
+        del_check.Checked = True
+    End Sub
+
+    Private Sub del_stop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles del_stop.Click
+        del_check.Checked = False
+    End Sub
+
+    Private Sub Button88_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button88.Click
+        ahangari_check.Checked = Not ahangari_check.Checked
+    End Sub
+
+    Private Sub Button75_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button75.Click
+        CheckBox39.Checked = Not CheckBox39.Checked
+    End Sub
+
+    Private Sub Button62_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button62.Click
+        ' Ticks every item of the celebration list.
+        For i As Integer = 0 To jashn_list.Items.Count - 1
+            jashn_list.SetItemChecked(i, True)
+        Next
+    End Sub
+
+    Private Sub check_Update_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles check_Update.Click
+        MessageBox.Show(update_message(System.Configuration.ConfigurationManager.AppSettings("update_url")))
+    End Sub
+
+    ''' <summary>
+    ''' What the update check says, from the newest version number read at url.
+    ''' </summary>
+    Friend Function update_message(ByVal url As String) As String
+        Dim newest As Version
+        Try
+            Using client As New System.Net.WebClient()
+                newest = New Version(client.DownloadString(url).Trim())
+            End Using
+        Catch
+            Return "بررسی نسخه جدید ممکن نشد."
+        End Try
+        If newest > My.Application.Info.Version Then Return "نسخه " & newest.ToString() & " منتشر شده است."
+        Return "این نسخه، جدیدترین نسخه است."
+    End Function
+
 End Class
