@@ -65,13 +65,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' The start of "newdid=" is found in a lower-cased copy, but the cut is taken from the
     ''' original text. For "x?newdid=123", InStr gives 3, a becomes 10, and Mid(s, 9, 4) yields
-    ''' "=123". The cut always runs to the end of the string.
+    ''' "=123". The cut always runs to the end of the string; text without the marker gives Nothing.
     ''' </summary>
     Private Function find_newdid_in_string(ByVal s As String) As String
         On Error Resume Next
         Dim a As Integer = 0
         Dim t As String = s.ToLower
         a = InStr((t), "newdid=")
+        If a = 0 Then Exit Function
         a = a + 7
         t = s
         t = Mid(t, a - 1, t.Length - a + 2)
@@ -86,6 +87,7 @@ Partial Public Class Form1
         Dim t As String = web.Document.GetElementById("currentVillage").GetAttribute("href").ToString
         Dim a As Integer = 0
         a = InStr((t.ToLower), "newdid=")
+        If a = 0 Then Exit Function
         a = a + 7
         t = Mid(t, a - 1, t.Length - a + 2)
         t = fix_number(t)

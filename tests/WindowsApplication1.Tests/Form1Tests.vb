@@ -83,11 +83,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub FixNumberTakesTheIdFromWhatItsCallersCut()
+    Public Sub NewdidIsTheVillageIdAfterItsMarkerOrNothing()
+        Dim find As MethodInfo = GetType(Form1).GetMethod("find_newdid_in_string", BindingFlags.Instance Or BindingFlags.NonPublic)
         Using f As New Form1()
-            Assert.Equal("123", f.fix_number("=123"))
-            Assert.Equal("123", f.fix_number("=123&c=5"))
-            Assert.Equal("", f.fix_number("=&c"))
+            Assert.Equal("123", find.Invoke(f, New Object() {"x?NewDid=123&c=5"}))
+            Assert.Null(find.Invoke(f, New Object() {"dorf1.php?id=39&c=5"}))
         End Using
     End Sub
 
