@@ -223,7 +223,7 @@ Partial Class Form1
         Me.Panel7.SuspendLayout()
         Me.MenuStrip2.SuspendLayout()
         Me.SuspendLayout()
-        InitializeComponentPart3()
+        InitializeFirstThreePages()
         '
         'TabControl1
         '
@@ -870,7 +870,7 @@ Partial Class Form1
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeFirstThreePages()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Button31.TabIndex = 42
         Me.Button31.Text = "همه ارتقاء یابد"

@@ -16,7 +16,7 @@ End Module
 Public Class Form1Tests
 
     <Fact>
-    Public Sub MainWindowHoldsItsFourPagesAndPart3ControlsOnTheFirst()
+    Public Sub MainWindowHoldsItsFourPagesAndTheWorkControlsOnTheFirst()
         Using f As New Form1()
             Assert.Equal(New TabPage() {f.TabPage1, f.TabPage2, f.TabPage6, f.TabPage9}, f.TabControl1.TabPages.Cast(Of TabPage)().ToArray())
             Assert.Same(f.TabPage1, f.Button24.Parent)
