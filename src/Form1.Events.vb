@@ -71,7 +71,7 @@ Partial Public Class Form1
         On Error Resume Next
         Dim a As Integer = 0
         Dim t As String = s.ToLower
-        a = InStr((t), "newdid=")
+        a = InStr(t, "newdid=")
         If a = 0 Then Exit Function
         a = a + 7
         t = s
@@ -84,9 +84,9 @@ Partial Public Class Form1
 
     Private Function find_active_did(ByVal web As WebBrowser) As String
         On Error Resume Next
-        Dim t As String = web.Document.GetElementById("currentVillage").GetAttribute("href").ToString
+        Dim t As String = web.Document.GetElementById("currentVillage").GetAttribute("href")
         Dim a As Integer = 0
-        a = InStr((t.ToLower), "newdid=")
+        a = InStr(t.ToLower, "newdid=")
         If a = 0 Then Exit Function
         a = a + 7
         t = Mid(t, a - 1, t.Length - a + 2)
